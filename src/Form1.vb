@@ -35,7 +35,13 @@ Public Class Form1
         Select Case e.KeyChar
             ' Chr(8) is backspace and the comma is the decimal mark. Minus signs and dots are
             ' swallowed, so a sign can only come from BtSigno.
-            Case Chr(8), "0" To "9", ","
+            Case "0" To "9", ","
+                ' Digits and the comma are written by Bt1_Click, as if their button was pressed.
+                Bt1_Click(Panel2.Controls(If(e.KeyChar = ",", "BtPunto", "Bt" & e.KeyChar)), e)
+                e.Handled = True
+            Case Chr(8)
+                ' Backspace on a sign and one digit takes the sign too, as BtRetro does.
+                If TextboxPantalla.Text.Length = 2 And TextboxPantalla.Text.StartsWith("-") Then TextboxPantalla.Text = ""
                 e.Handled = False
             Case Else
                 e.Handled = True
@@ -44,18 +50,22 @@ Public Class Form1
 
     Private Sub Bt1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Bt7.Click, Bt9.Click, BtPunto.Click, Bt4.Click, Bt5.Click, Bt6.Click, Bt1.Click, Bt2.Click, Bt3.Click, Bt8.Click, Bt0.Click
         '**** LOS NÚMEROS (PULSAR los botones o el teclado) van escribiéndose en la PANTALLA *****
+        ' One comma to a number, and a comma alone is written "0,", so CDbl can read the display.
+        Dim Cifra As String = sender.Text
+        If Cifra = "," And (TocaBorrar Or TextboxPantalla.Text = "") Then Cifra = "0,"
+        If Cifra = "," And TextboxPantalla.Text.Contains(",") Then Cifra = ""
         If TocaBorrar = False Then
             ' 12 matches the display's MaxLength and the caret position used in PantallaCursor.
             If TextboxPantalla.Text.Length < 12 Then
-                TextboxPantalla.Text = TextboxPantalla.Text & sender.Text
+                TextboxPantalla.Text = TextboxPantalla.Text & Cifra
             ElseIf TextboxPantalla.Text.Length = 12 Then
                 '**** Si quieres meter más de 12 números ****
                 MessageBox.Show("Ya hay 12 números en la pantalla.", "Más de 12 NO")
             ElseIf TextboxPantalla.Text = "" Then
-                TextboxPantalla.Text = sender.Text
+                TextboxPantalla.Text = Cifra
             End If
         Else
-            TextboxPantalla.Text = sender.Text
+            TextboxPantalla.Text = Cifra
             TocaBorrar = False
         End If
     

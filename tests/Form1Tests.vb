@@ -89,15 +89,21 @@ Public Class Form1Tests
         Pulsar("BtAcero", "1234567890123")
         Assert.Equal("Más de 12 NO", Cerrada.Text)
         Assert.Equal("123456789012", Pantalla())
+        Pulsar("BtAcero", ",,5+1=")
+        Assert.Equal("1,5", Pantalla())
     End Sub
 
     <Fact>
-    Public Sub Teclado_DejaPasarSoloCifrasComaYRetroceso()
-        For Each c In "09," & Chr(8) & "a-."
+    Public Sub Teclado_EscribeCifrasYComaComoLosBotonesYDejaPasarRetroceso()
+        For Each c In ",5,9" & Chr(8) & "a-."
             Dim e As New KeyPressEventArgs(c)
             Invocar(Buscar("TextboxPantalla"), "OnKeyPress", e)
-            Assert.Equal("a-.".Contains(c), e.Handled)
+            Assert.Equal(c <> Chr(8), e.Handled)
         Next
+        Assert.Equal("0,59", Pantalla())
+        Pulsar("BtAcero", "5", "BtSigno")
+        Invocar(Buscar("TextboxPantalla"), "OnKeyPress", New KeyPressEventArgs(Chr(8)))
+        Assert.Equal("", Pantalla())
     End Sub
 
     <Fact>
