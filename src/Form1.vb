@@ -151,6 +151,9 @@ Public Class Form1
             TextboxPantalla.Text = ""
             Operador = "+"
 
+        ElseIf Operador <> "" Then
+            ' A second operator in a row replaces the pending one and keeps the left operand.
+            Operador = "+"
         Else
             Resultado = 0
         End If
@@ -166,6 +169,8 @@ Public Class Form1
             TextboxPantalla.Text = ""
             Operador = "-"
 
+        ElseIf Operador <> "" Then
+            Operador = "-"
         Else
             Resultado = 0
         End If
@@ -179,6 +184,8 @@ Public Class Form1
             TextboxPantalla.Text = ""
             Operador = "*"
 
+        ElseIf Operador <> "" Then
+            Operador = "*"
         Else
             Resultado = 0
         End If
@@ -192,6 +199,8 @@ Public Class Form1
             TextboxPantalla.Text = ""
             Operador = "/"
 
+        ElseIf Operador <> "" Then
+            Operador = "/"
         Else
             Resultado = 0
         End If

@@ -112,6 +112,8 @@ Public Class Form1Tests
         Assert.Equal("20", Pantalla())
         Pulsar("1/3=")
         Assert.Equal("0,333", Pantalla())
+        Pulsar("5+-3=")
+        Assert.Equal("2", Pantalla())
         Pulsar("7-12")
         Invocar(Calc, "ProcessDialogKey", Keys.Enter)
         Assert.Equal("-5", Pantalla())
@@ -119,7 +121,7 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub PantallaVacia_DescartaElPrimerOperando()
-        For Each boton In {"BtSuma", "BtIgual", "BtCuadrado", "BtSqrt"}
+        For Each boton In {"BtIgual", "BtCuadrado", "BtSqrt"}
             Pulsar("BtAcero", "5+", boton, "3=")
             Assert.Equal("3", Pantalla())
         Next
