@@ -214,6 +214,7 @@ Public Class Form1
             '**** "ROUND" limita los decimales en el resultado a 3 ***
             Dim prov As Double = TextboxPantalla.Text ^ 2
             TextboxPantalla.Text = Math.Round(prov, 3)
+            TocaBorrar = True
             Dim IndexE As Integer
             ' Large results turn into exponent text once converted, e.g. squaring 100000000 shows
             ' 1E+16. That "E" is how an overflowing display is detected.
@@ -262,6 +263,7 @@ Public Class Form1
             prov3 = Math.Sqrt(TextboxPantalla.Text)
             '**** ROUND limita los decimales en el resultado a 3 ***
             TextboxPantalla.Text = System.Math.Round(prov3, 3, MidpointRounding.ToEven)
+            TocaBorrar = True
         End If
     End Sub
 
