@@ -278,7 +278,7 @@ Public Class Form1
                 '***** FUNCIONA BIEN CUANDO QUEDAN SÓLO LOS DOS ÚLTIMOS NÚMEROS (SIN COMA)
             Else
                 '*** BORRA el NEGATIVO ***
-                If Math.Sign(CDbl(TextboxPantalla.Text)) = -1 Then
+                If TextboxPantalla.Text.StartsWith("-") Then
                     TextboxPantalla.Text = ""
                     '*** BORRA la COMA hasta el final ***
                 ElseIf TextboxPantalla.Text = "0," Then

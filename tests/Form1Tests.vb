@@ -162,6 +162,8 @@ Public Class Form1Tests
         Assert.Equal("1", Pantalla())
         Pulsar("BtAcero", "5", "BtSigno", "BtRetro")
         Assert.Equal("", Pantalla())
+        Pulsar("0,5", "BtSigno", "BtRetro", "BtRetro", "BtRetro")
+        Assert.Equal("", Pantalla())
         Pulsar("0,", "BtRetro")
         Assert.Equal("", Pantalla())
         Pulsar("BtRetro")
