@@ -30,14 +30,14 @@ Public Class Form1
 
     End Sub
 
-    Private Sub TxtPantalla_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextboxPantalla.KeyPress
+    Private Sub TextboxPantalla_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextboxPantalla.KeyPress
         '**** PERMITE SÓLO NÚMEROS Y PUNTO ****
         Select Case e.KeyChar
             ' Chr(8) is backspace and the comma is the decimal mark. Minus signs and dots are
             ' swallowed, so a sign can only come from BtSigno.
             Case "0" To "9", ","
-                ' Digits and the comma are written by Bt1_Click, as if their button was pressed.
-                Bt1_Click(Panel2.Controls(If(e.KeyChar = ",", "BtPunto", "Bt" & e.KeyChar)), e)
+                ' Digits and the comma are written by BtNumero_Click, as if their button was pressed.
+                BtNumero_Click(Panel2.Controls(If(e.KeyChar = ",", "BtPunto", "Bt" & e.KeyChar)), e)
                 e.Handled = True
             Case Chr(8)
                 ' Backspace on a sign and one digit takes the sign too, as BtRetro does.
@@ -48,7 +48,7 @@ Public Class Form1
         End Select
     End Sub
 
-    Private Sub Bt1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Bt7.Click, Bt9.Click, BtPunto.Click, Bt4.Click, Bt5.Click, Bt6.Click, Bt1.Click, Bt2.Click, Bt3.Click, Bt8.Click, Bt0.Click
+    Private Sub BtNumero_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Bt7.Click, Bt9.Click, BtPunto.Click, Bt4.Click, Bt5.Click, Bt6.Click, Bt1.Click, Bt2.Click, Bt3.Click, Bt8.Click, Bt0.Click
         '**** LOS NÚMEROS (PULSAR los botones o el teclado) van escribiéndose en la PANTALLA *****
         ' One comma to a number, and a comma alone is written "0,", so CDbl can read the display.
         Dim Cifra As String = sender.Text
