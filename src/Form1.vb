@@ -4,7 +4,6 @@ Public Class Form1
     Dim Resultado As Double
     Dim Operador As String
     Dim TocaBorrar As Boolean
-    Dim prov3 As Double
     ''' <summary>
     ''' Carriage return used as the line break inside message boxes.
     ''' </summary>
@@ -212,14 +211,11 @@ Public Class Form1
         '**** AL PULSAR CUADRADO se hace el cuadrado del número META EN TEXTBOX PANTALLA ****
         If TextboxPantalla.Text.Length > 0 Then
             '**** "ROUND" limita los decimales en el resultado a 3 ***
-            Dim prov As Double = TextboxPantalla.Text ^ 2
-            TextboxPantalla.Text = Math.Round(prov, 3)
+            TextboxPantalla.Text = Math.Round(TextboxPantalla.Text ^ 2, 3)
             TocaBorrar = True
-            Dim IndexE As Integer
             ' Large results turn into exponent text once converted, e.g. squaring 100000000 shows
             ' 1E+16. That "E" is how an overflowing display is detected.
-            IndexE = TextboxPantalla.Text.IndexOf("E")
-            If IndexE >= 0 Then
+            If TextboxPantalla.Text.IndexOf("E") >= 0 Then
                 MessageBox.Show("El resultado es muy grande." & SaltoLinea & "Vamos a empezar de nuevo.", "Número grande NO")
                 TextboxPantalla.Text = ""
             End If
@@ -260,9 +256,8 @@ Public Class Form1
             If Math.Sign(CDbl(TextboxPantalla.Text)) = -1 Then
                 TextboxPantalla.Text = TextboxPantalla.Text.Remove(0, 1)
             End If
-            prov3 = Math.Sqrt(TextboxPantalla.Text)
             '**** ROUND limita los decimales en el resultado a 3 ***
-            TextboxPantalla.Text = System.Math.Round(prov3, 3, MidpointRounding.ToEven)
+            TextboxPantalla.Text = System.Math.Round(Math.Sqrt(TextboxPantalla.Text), 3, MidpointRounding.ToEven)
             TocaBorrar = True
         End If
     End Sub
