@@ -12,7 +12,7 @@ Public Class Form1
     Private Sub PantallaCursor()
         '**** MANTIENE EL FOCO EN TEXTBOXPANTALLA y CURSOR AL FINAL ****
         Me.TextboxPantalla.Focus()
-        Me.TextboxPantalla.SelectionStart = 12
+        Me.TextboxPantalla.SelectionStart = Me.TextboxPantalla.MaxLength
         Me.TextboxPantalla.SelectionLength = 0
     End Sub
 
@@ -54,10 +54,9 @@ Public Class Form1
         If Cifra = "," And (TocaBorrar Or TextboxPantalla.Text = "") Then Cifra = "0,"
         If Cifra = "," And TextboxPantalla.Text.Contains(",") Then Cifra = ""
         If TocaBorrar = False Then
-            ' 12 matches the display's MaxLength and the caret position used in PantallaCursor.
-            If TextboxPantalla.Text.Length < 12 Then
+            If TextboxPantalla.Text.Length < TextboxPantalla.MaxLength Then
                 TextboxPantalla.Text = TextboxPantalla.Text & Cifra
-            ElseIf TextboxPantalla.Text.Length = 12 Then
+            ElseIf TextboxPantalla.Text.Length = TextboxPantalla.MaxLength Then
                 '**** Si quieres meter más de 12 números ****
                 MessageBox.Show("Ya hay 12 números en la pantalla.", "Más de 12 NO")
             ElseIf TextboxPantalla.Text = "" Then
