@@ -32,13 +32,13 @@ Public Class Form1
     Private Sub TextboxPantalla_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextboxPantalla.KeyPress
         '**** PERMITE SÓLO NÚMEROS Y PUNTO ****
         Select Case e.KeyChar
-            ' Chr(8) is backspace and the comma is the decimal mark. Minus signs and dots are
+            ' The comma is the decimal mark. Minus signs and dots are
             ' swallowed, so a sign can only come from BtSigno.
             Case "0" To "9", ","
                 ' Digits and the comma are written by BtNumero_Click, as if their button was pressed.
                 BtNumero_Click(Panel2.Controls(If(e.KeyChar = ",", "BtPunto", "Bt" & e.KeyChar)), e)
                 e.Handled = True
-            Case Chr(8)
+            Case ControlChars.Back
                 ' Backspace on a sign and one digit takes the sign too, as BtRetro does.
                 If TextboxPantalla.Text.Length = 2 And TextboxPantalla.Text.StartsWith("-") Then TextboxPantalla.Text = ""
                 e.Handled = False

@@ -95,14 +95,14 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub Teclado_EscribeCifrasYComaComoLosBotonesYDejaPasarRetroceso()
-        For Each c In ",5,9" & Chr(8) & "a-."
+        For Each c In ",5,9" & ControlChars.Back & "a-."
             Dim e As New KeyPressEventArgs(c)
             Invocar(Buscar("TextboxPantalla"), "OnKeyPress", e)
-            Assert.Equal(c <> Chr(8), e.Handled)
+            Assert.Equal(c <> ControlChars.Back, e.Handled)
         Next
         Assert.Equal("0,59", Pantalla())
         Pulsar("BtAcero", "5", "BtSigno")
-        Invocar(Buscar("TextboxPantalla"), "OnKeyPress", New KeyPressEventArgs(Chr(8)))
+        Invocar(Buscar("TextboxPantalla"), "OnKeyPress", New KeyPressEventArgs(ControlChars.Back))
         Assert.Equal("", Pantalla())
     End Sub
 
